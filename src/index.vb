@@ -19,6 +19,7 @@ Public Class index
     Dim first As Boolean
     Dim primo As Boolean
     Dim radianti As Boolean
+    Dim registro As New List(Of String)
     Public Sub punto()
         stringa = testo.Text
         n = Len(stringa)
@@ -285,6 +286,7 @@ errore:
         a = Val(testo.Text)
         ris.Text = "( " + CStr(a) + " ) / 2 = "
         testo.Text = a / 2
+        registro.Add(ris.Text & testo.Text)
     End Sub
 
     Private Sub cterzi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cterzi.Click
@@ -304,6 +306,7 @@ errore:
         a = Val(testo.Text)
         ris.Text = "( " + CStr(a) + " ) / 3 = "
         testo.Text = a / 3
+        registro.Add(ris.Text & testo.Text)
     End Sub
 
     Private Sub cdifferenza_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cdifferenza.Click
@@ -399,15 +402,19 @@ errore:
                 ris.Text = ris.Text + CStr(b) + " ) = "
                 If b <> Fix(b) Then
                     MsgBox(msgs(12), MsgBoxStyle.Exclamation, "Error")
+                    Exit Sub
                 Else
                     testo.Text = a ^ b
                 End If
         End Select
+        registro.Add(ris.Text & testo.Text)
     End Sub
 
    
     Private Sub SaveLogToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveLogToolStripMenuItem.Click
-        SaveFileDialog.ShowDialog()
+        If SaveFileDialog.ShowDialog() = DialogResult.OK Then
+            System.IO.File.WriteAllLines(SaveFileDialog.FileName, registro)
+        End If
     End Sub
 
     Private Sub ccancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ccancel.Click
@@ -435,6 +442,7 @@ errore:
         a = Val(testo.Text)
         ris.Text = "( " + CStr(a) + " ) / 5 = "
         testo.Text = a / 5
+        registro.Add(ris.Text & testo.Text)
     End Sub
 
     Private Sub cdecimo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cdecimo.Click
@@ -454,6 +462,7 @@ errore:
         a = Val(testo.Text)
         ris.Text = "( " + CStr(a) + " ) / 10 = "
         testo.Text = a / 10
+        registro.Add(ris.Text & testo.Text)
     End Sub
 
     Private Sub ccentesimo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ccentesimo.Click
@@ -473,6 +482,7 @@ errore:
         a = Val(testo.Text)
         ris.Text = "( " + CStr(a) + " ) / 100 = "
         testo.Text = a / 100
+        registro.Add(ris.Text & testo.Text)
     End Sub
 
     Private Sub cmillesimo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmillesimo.Click
@@ -492,6 +502,7 @@ errore:
         a = Val(testo.Text)
         ris.Text = "( " + CStr(a) + " ) / 1000 = "
         testo.Text = a / 1000
+        registro.Add(ris.Text & testo.Text)
     End Sub
 
     Private Sub cquadrato_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cquadrato.Click
@@ -511,6 +522,7 @@ errore:
         a = Val(testo.Text)
         ris.Text = "( " + CStr(a) + " )²  = "
         testo.Text = a * a
+        registro.Add(ris.Text & testo.Text)
     End Sub
 
     Private Sub ccubo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ccubo.Click
@@ -530,6 +542,7 @@ errore:
         a = Val(testo.Text)
         ris.Text = "( " + CStr(a) + " )³  = "
         testo.Text = a * a * a
+        registro.Add(ris.Text & testo.Text)
     End Sub
 
     Private Sub cresto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cresto.Click
@@ -605,7 +618,39 @@ errore:
     End Sub
 
     Private Sub cscomp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cscomp.Click
-
+        If testo.Text = "" Then
+            MsgBox(msgs(10), MsgBoxStyle.Exclamation, msgs(9))
+            testo.Text = ""
+            testo.Focus()
+            Exit Sub
+        End If
+        If Not IsNumeric(testo.Text) Then
+            MsgBox(msgs(11), MsgBoxStyle.Exclamation, msgs(9))
+            testo.Text = ""
+            testo.Focus()
+            Exit Sub
+        End If
+        punto()
+        a = Val(testo.Text)
+        If a < 2 Or a <> Fix(a) Then
+            MsgBox("Attention. There is a mistake with a value.", MsgBoxStyle.Exclamation, msgs(9))
+            Exit Sub
+        End If
+        ris.Text = "( " + CStr(a) + " ) = "
+        stringa = ""
+        n = a
+        d = 2
+        Do While n > 1
+            If n Mod d = 0 Then
+                If stringa <> "" Then stringa = stringa + " x "
+                stringa = stringa + CStr(d)
+                n = n / d
+            Else
+                d = d + 1
+            End If
+        Loop
+        testo.Text = stringa
+        registro.Add(ris.Text & testo.Text)
     End Sub
 
     Private Sub cmoltiplicazione_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmoltiplicazione.Click
@@ -695,5 +740,154 @@ errore:
 
     Private Sub GraphToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GraphToolStripMenuItem.Click
         graph.Show()
+    End Sub
+
+    Private Sub cseno_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cseno.Click
+        If testo.Text = "" Then
+            MsgBox(msgs(10), MsgBoxStyle.Exclamation, msgs(9))
+            testo.Text = ""
+            testo.Focus()
+            Exit Sub
+        End If
+        If Not IsNumeric(testo.Text) Then
+            MsgBox(msgs(11), MsgBoxStyle.Exclamation, msgs(9))
+            testo.Text = ""
+            testo.Focus()
+            Exit Sub
+        End If
+        punto()
+        a = Val(testo.Text)
+        If shift = False Then
+            If radianti = False Then
+                a = a * Math.PI / 180
+            End If
+            testo.Text = Math.Sin(a)
+        ElseIf radianti Then
+            testo.Text = Math.Asin(a)
+        Else
+            testo.Text = Math.Asin(a) * 180 / Math.PI
+        End If
+    End Sub
+
+    Private Sub ccoseno_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ccoseno.Click
+        If testo.Text = "" Then
+            MsgBox(msgs(10), MsgBoxStyle.Exclamation, msgs(9))
+            testo.Text = ""
+            testo.Focus()
+            Exit Sub
+        End If
+        If Not IsNumeric(testo.Text) Then
+            MsgBox(msgs(11), MsgBoxStyle.Exclamation, msgs(9))
+            testo.Text = ""
+            testo.Focus()
+            Exit Sub
+        End If
+        punto()
+        a = Val(testo.Text)
+        If shift = False Then
+            If radianti = False Then
+                a = a * Math.PI / 180
+            End If
+            testo.Text = Math.Cos(a)
+        ElseIf radianti Then
+            testo.Text = Math.Acos(a)
+        Else
+            testo.Text = Math.Acos(a) * 180 / Math.PI
+        End If
+    End Sub
+
+    Private Sub ctangente_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ctangente.Click
+        If testo.Text = "" Then
+            MsgBox(msgs(10), MsgBoxStyle.Exclamation, msgs(9))
+            testo.Text = ""
+            testo.Focus()
+            Exit Sub
+        End If
+        If Not IsNumeric(testo.Text) Then
+            MsgBox(msgs(11), MsgBoxStyle.Exclamation, msgs(9))
+            testo.Text = ""
+            testo.Focus()
+            Exit Sub
+        End If
+        punto()
+        a = Val(testo.Text)
+        If shift = False Then
+            If radianti = False Then
+                a = a * Math.PI / 180
+            End If
+            testo.Text = Math.Tan(a)
+        ElseIf radianti Then
+            testo.Text = Math.Atan(a)
+        Else
+            testo.Text = Math.Atan(a) * 180 / Math.PI
+        End If
+    End Sub
+
+    Private Sub cradice_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cradice.Click
+        If testo.Text = "" Then
+            MsgBox(msgs(10), MsgBoxStyle.Exclamation, msgs(9))
+            testo.Text = ""
+            testo.Focus()
+            Exit Sub
+        End If
+        If Not IsNumeric(testo.Text) Then
+            MsgBox(msgs(11), MsgBoxStyle.Exclamation, msgs(9))
+            testo.Text = ""
+            testo.Focus()
+            Exit Sub
+        End If
+        punto()
+        a = Val(testo.Text)
+        ris.Text = "√( " + CStr(a) + " ) = "
+        testo.Text = Math.Sqrt(a)
+        registro.Add(ris.Text & testo.Text)
+    End Sub
+
+    Private Sub cradcubica_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cradcubica.Click
+        If testo.Text = "" Then
+            MsgBox(msgs(10), MsgBoxStyle.Exclamation, msgs(9))
+            testo.Text = ""
+            testo.Focus()
+            Exit Sub
+        End If
+        If Not IsNumeric(testo.Text) Then
+            MsgBox(msgs(11), MsgBoxStyle.Exclamation, msgs(9))
+            testo.Text = ""
+            testo.Focus()
+            Exit Sub
+        End If
+        punto()
+        a = Val(testo.Text)
+        ris.Text = "∛( " + CStr(a) + " ) = "
+        testo.Text = Math.Sign(a) * Math.Abs(a) ^ (1 / 3)
+        registro.Add(ris.Text & testo.Text)
+    End Sub
+
+    Private Sub cinverso_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cinverso.Click
+        If testo.Text = "" Then
+            MsgBox(msgs(10), MsgBoxStyle.Exclamation, msgs(9))
+            testo.Text = ""
+            testo.Focus()
+            Exit Sub
+        End If
+        If Not IsNumeric(testo.Text) Then
+            MsgBox(msgs(11), MsgBoxStyle.Exclamation, msgs(9))
+            testo.Text = ""
+            testo.Focus()
+            Exit Sub
+        End If
+        punto()
+        a = Val(testo.Text)
+        ris.Text = "1 / ( " + CStr(a) + " ) = "
+        testo.Text = 1 / a
+        registro.Add(ris.Text & testo.Text)
+    End Sub
+
+    Private Sub canalisi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles canalisi.Click
+        analisi.Show()
+    End Sub
+
+    Private Sub cdiv_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cdiv.Click
+        div2.Show()
     End Sub
 End Class

@@ -1,0 +1,2 @@
+@echo off
+start http://www.calchome.example/simplex/bug.html
