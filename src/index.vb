@@ -742,6 +742,19 @@ errore:
         graph.Show()
     End Sub
 
+    ''' <summary>
+    ''' The function of sin x, cos x or tan x, or after SHIFT its inverse, in the ANGLES MODE chosen:
+    ''' in degrees the input of the function and the result of the inverse are converted.
+    ''' </summary>
+    Private Function trigonometria(ByVal funzione As Func(Of Double, Double), ByVal inversa As Func(Of Double, Double), ByVal x As Double) As Double
+        If shift Then
+            If radianti Then Return inversa(x)
+            Return inversa(x) * 180 / Math.PI
+        End If
+        If radianti = False Then x = x * Math.PI / 180
+        Return funzione(x)
+    End Function
+
     Private Sub cseno_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cseno.Click
         If testo.Text = "" Then
             MsgBox(msgs(10), MsgBoxStyle.Exclamation, msgs(9))
@@ -757,16 +770,7 @@ errore:
         End If
         punto()
         a = Val(testo.Text)
-        If shift = False Then
-            If radianti = False Then
-                a = a * Math.PI / 180
-            End If
-            testo.Text = Math.Sin(a)
-        ElseIf radianti Then
-            testo.Text = Math.Asin(a)
-        Else
-            testo.Text = Math.Asin(a) * 180 / Math.PI
-        End If
+        testo.Text = trigonometria(AddressOf Math.Sin, AddressOf Math.Asin, a)
     End Sub
 
     Private Sub ccoseno_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ccoseno.Click
@@ -784,16 +788,7 @@ errore:
         End If
         punto()
         a = Val(testo.Text)
-        If shift = False Then
-            If radianti = False Then
-                a = a * Math.PI / 180
-            End If
-            testo.Text = Math.Cos(a)
-        ElseIf radianti Then
-            testo.Text = Math.Acos(a)
-        Else
-            testo.Text = Math.Acos(a) * 180 / Math.PI
-        End If
+        testo.Text = trigonometria(AddressOf Math.Cos, AddressOf Math.Acos, a)
     End Sub
 
     Private Sub ctangente_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ctangente.Click
@@ -811,16 +806,7 @@ errore:
         End If
         punto()
         a = Val(testo.Text)
-        If shift = False Then
-            If radianti = False Then
-                a = a * Math.PI / 180
-            End If
-            testo.Text = Math.Tan(a)
-        ElseIf radianti Then
-            testo.Text = Math.Atan(a)
-        Else
-            testo.Text = Math.Atan(a) * 180 / Math.PI
-        End If
+        testo.Text = trigonometria(AddressOf Math.Tan, AddressOf Math.Atan, a)
     End Sub
 
     Private Sub cradice_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cradice.Click

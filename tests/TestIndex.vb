@@ -243,6 +243,18 @@ Public Class TestIndex
     End Sub
 
     <Fact>
+    Sub PercentualeMemorieEFrecce_RestanoComeSono()
+        Esegui(Sub()
+                   Dim i = ApriIndex()
+                   i.AdvancedControlsToolStripMenuItem.PerformClick()
+                   i.testo.Text = "5"
+                   Premi({i.cpercentuale, i.cemme, i.cm2})
+                   Assert.Equal({"5", ""}, {i.testo.Text, i.ris.Text})
+                   Assert.False(i.cavanti.Enabled Or i.cdietro.Enabled)
+               End Sub)
+    End Sub
+
+    <Fact>
     Sub SalvaRegistro_UnCalcoloPerRigaEAnnulla()
         Dim file = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".txt")
         Esegui(Sub()

@@ -17,6 +17,8 @@ Public Class TestWeb
             Loop
             FileIO.FileSystem.CopyDirectory(IO.Path.Combine(radice.FullName, "stubs", "www.calchome.example"), cartella)
             IO.File.WriteAllText(IO.Path.Combine(cartella, "simplex", "version.pc"), versione)
+            ' The check downloads into the program's folder and won't overwrite what a stopped run left.
+            IO.File.Delete(IO.Path.Combine(Application.StartupPath, "version.pc"))
             server = Process.Start(New ProcessStartInfo("python3", "-m http.server 80 --bind 127.0.0.1 --directory " & cartella) With {.UseShellExecute = False})
             Dim fine = Now.AddSeconds(10)
             Do
