@@ -23,11 +23,14 @@ Public Class graph
         g.DrawLine(Pens.Black, 0, cy, pgrafico.Width, cy)
         g.DrawLine(Pens.Black, cx, 0, cx, pgrafico.Height)
         Dim penna As New Pen(Color.Red, 2)
-        Dim x1, x2 As Double
-        For px As Integer = 1 To pgrafico.Width - 1
-            x1 = (px - 1 - cx) / scala
-            x2 = (px - cx) / scala
-            g.DrawLine(penna, px - 1, CSng(cy - (a * x1 * x1 + b * x1 + c) * scala), px, CSng(cy - (a * x2 * x2 + b * x2 + c) * scala))
+        ' Each column of pixels gets its point of the curve, joined to the one before it.
+        Dim x As Double
+        Dim y, yprima As Single
+        For px As Integer = 0 To pgrafico.Width - 1
+            x = (px - cx) / scala
+            y = cy - (a * x * x + b * x + c) * scala
+            If px > 0 Then g.DrawLine(penna, px - 1, yprima, px, y)
+            yprima = y
         Next
         penna.Dispose()
         g.Dispose()
