@@ -37,6 +37,8 @@ Module Aiuto
                        For Each f In Application.OpenForms.Cast(Of Form)().ToArray()
                            f.Close()
                        Next
+                       ' Until the thread pumps again, the X server still shows the closed windows.
+                       Application.DoEvents()
                        fatto.Set()
                    End Sub)
         fatto.Wait()
