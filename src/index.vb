@@ -85,8 +85,13 @@ errore:
         Dim riproduci As New System.Media.SoundPlayer("start.wav")
         riproduci.Play()
         finale = True
+        Dim impostazioni As New System.IO.StreamReader("settings.ini")
+        impostazioni.ReadLine()
+        Dim visit As Boolean = Mid(impostazioni.ReadLine, 7, 3) = "yes"
+        Dim agg As Boolean = Mid(impostazioni.ReadLine, 8, 3) = "yes"
+        impostazioni.Close()
         If finale Then
-            navigazione.Show()
+            If visit Then navigazione.Show()
             MsgBox("This is the Alpha 2 version of the Simplex Calculator. Please report all the bugs that you recognise.")
         End If
         Dim ln As String
@@ -105,6 +110,7 @@ errore:
         ConstantsToolStripMenuItem.Text = msgs(8)
         Me.Text = lingua + " alpha 2 (v. " + Application.ProductVersion + ")"
         testo0.Close()
+        If agg Then aggiorna()
         primo = False
     End Sub
 

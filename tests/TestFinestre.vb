@@ -2,7 +2,7 @@
 Public Class TestFinestre
 
     ''' <summary>Runs the action with the given settings.ini, then puts the shipped one back.</summary>
-    Private Shared Sub ConImpostazioni(ByVal righe As String(), ByVal azione As Action)
+    Friend Shared Sub ConImpostazioni(ByVal righe As String(), ByVal azione As Action)
         Dim originale = IO.File.ReadAllText("settings.ini")
         Try
             IO.File.WriteAllLines("settings.ini", righe)

@@ -52,6 +52,19 @@ Public Class TestWeb
     End Sub
 
     <Fact>
+    Sub Avvio_SenzaVisitaConAggiornamento_ChiedeSeScaricare()
+        Using New Sito("3")
+            Esegui(Sub() TestFinestre.ConImpostazioni({"lan=en", "visit=no", "update=yes", "setmainwincal=no"},
+                Sub()
+                    Risposta = DialogResult.No
+                    Finestre.index.Show()
+                    Assert.Empty(Application.OpenForms.OfType(Of navigazione)())
+                    Assert.Equal(Messaggio(4), Messaggi.Last())
+                End Sub))
+        End Using
+    End Sub
+
+    <Fact>
     Sub VersioneUguale_HaiGiaLUltima()
         Using New Sito("2")
             Esegui(Sub()
