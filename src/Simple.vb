@@ -206,11 +206,11 @@ Public Class simple
     Private Sub tuno_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tuno.KeyPress
         ' KeyPress fires before the character reaches the box, so the button handler reads the
         ' number without the operator symbol. Clearing KeyChar afterwards keeps the symbol out of
-        ' the box.
+        ' the box. A minus typed in the empty box is the sign of a negative number, and goes in.
         If e.KeyChar = "+" Then
             csomma.PerformClick()
             e.KeyChar = ""
-        ElseIf e.KeyChar = "-" Then
+        ElseIf e.KeyChar = "-" And tuno.Text <> "" Then
             cdifferenza.PerformClick()
             e.KeyChar = ""
         ElseIf e.KeyChar = "x" Or e.KeyChar = "*" Then

@@ -22,12 +22,12 @@ Public Class cronos
             minuti = Val(tminuti.Text)
             cent = Val(tcent.Text)
         End If
-        ' The tick handler compares with 59 by equality, so a larger starting value would never
-        ' wrap. Hours have no upper limit.
+        ' The tick handler compares with 59, and cents with 99, by equality, so a larger starting
+        ' value would never wrap. Hours have no upper limit.
         If ore < 0 Or _
            secondi < 0 Or secondi > 59 Or _
           minuti < 0 Or minuti > 59 Or _
-          cent < 0 Or cent > 59 Then
+          cent < 0 Or cent > 99 Then
             MsgBox("Attention. There is a mistake with a value.", MsgBoxStyle.Exclamation, "Error")
             Exit Sub
         Else
@@ -39,12 +39,12 @@ Public Class cronos
     End Sub
 
     ''' <summary>
-    ''' Runs every 10 ms, per the designer Interval. Hundredths wrap at 59 into seconds.
+    ''' Runs every 10 ms, per the designer Interval. Hundredths wrap at 99 into seconds.
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ' Carries from hundredths up to hours, and each field is rewritten only when it changes,
-        ' so 0:59:59:59 becomes 1:0:0:0 in one tick.
-        If cent = 59 Then
+        ' so 0:59:59:99 becomes 1:0:0:0 in one tick.
+        If cent = 99 Then
             cent = 0
             tcent.Text = cent
             If secondi = 59 Then

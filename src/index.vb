@@ -51,9 +51,9 @@ Public Class index
         sr.Close()
         Kill(Application.StartupPath + "\version.pc")
         versione_online = Int(stringa)
-        versione = Application.ProductVersion
+        versione = Val(Application.ProductVersion)
         If versione_online > versione Then
-            Dim risp = MsgBox(msgs(4), MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.Question)
+            Dim risp = MsgBox(msgs(4), MsgBoxStyle.YesNo + MsgBoxStyle.Question)
             If risp = MsgBoxResult.Yes Then
                 My.Computer.Network.DownloadFile("http://www.calchome.example/simplex/link.pc", Application.StartupPath + "\link.pc")
                 fs = New System.IO.FileStream(Application.StartupPath + "\link.pc", IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.Read)

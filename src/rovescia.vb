@@ -29,8 +29,9 @@ Public Class rovescia
         minuti = Val(tminuti.Text)
         cent = Val(tcent.Text)
 
-        ' Minutes, seconds and cents must lie in 0 to 60, because each field counts down from 60.
-        If ore < 0 Or secondi < 0 Or secondi > 60 Or minuti < 0 Or minuti > 60 Or cent < 0 Or cent > 60 Then
+        ' Minutes and seconds must lie in 0 to 60, because each field counts down from 60, and
+        ' cents, which are hundredths, in 0 to 99.
+        If ore < 0 Or secondi < 0 Or secondi > 60 Or minuti < 0 Or minuti > 60 Or cent < 0 Or cent > 99 Then
             MsgBox("Attention. There is a mistake with a value.", MsgBoxStyle.Exclamation, "Error")
             Exit Sub
         End If
@@ -43,6 +44,7 @@ Public Class rovescia
 
         cstart.Enabled = False
         cstop.Enabled = True
+        tore.BackColor = SystemColors.Window
 
         core = ore
         csec = secondi
@@ -50,22 +52,23 @@ Public Class rovescia
         cmin = minuti
 
         Dim vtot As Long
-        ' Each unit weighs 60 of the next, matching the tick loop: 2 seconds and 5 cents give 5 +
-        ' 2*60 = 125 steps.
-        vtot = cent + (secondi * 60) + (minuti * 60 * 60) + (ore * 60 * 60 * 60)
+        ' A second weighs 100 cents and each larger unit 60 of the next, matching the tick loop:
+        ' 2 seconds and 5 cents give 5 + 2*100 = 205 steps.
+        vtot = cent + (secondi * 100) + (minuti * 60 * 100) + (ore * 60 * 60 * 100)
         ProgressBar1.Maximum = vtot
         ProgressBar1.Minimum = 0
         ProgressBar1.Value = vtot
 
     End Sub
     ''' <summary>
-    ''' Restores the start values only; timers and the progress bar are left as they are.
+    ''' Restores the start values and the progress bar; the timers are left as they are.
     ''' </summary>
     Private Sub creset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles creset.Click
         cent = ccent
         secondi = csec
         minuti = cmin
         ore = core
+        ProgressBar1.Value = ProgressBar1.Maximum
 
         tore.Text = ore
         tsecondi.Text = secondi
@@ -85,8 +88,9 @@ Public Class rovescia
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        ' A borrow takes one tick, refills the lower field to 60 and leaves the progress bar
-        ' alone, so only cent decrements move it.
+        ' A borrow of a second refills the cents to 99 and is itself a hundredth, so it moves the
+        ' progress bar like a cent decrement; a borrow of a minute or an hour takes one tick,
+        ' refills the lower field to 60 and leaves the progress bar alone.
         If cent = 0 Then
             If secondi = 0 Then
                 If minuti = 0 Then
@@ -96,6 +100,8 @@ Public Class rovescia
                         ' open it again.
                         Timer1.Enabled = False
                         Timer2.Enabled = False
+                        cstop.Enabled = False
+                        cstart.Enabled = True
                         tore.BackColor = Color.Yellow
                         MsgBox("Count down completed.", MsgBoxStyle.Exclamation, "Info")
 
@@ -114,8 +120,9 @@ Public Class rovescia
             Else
                 secondi = secondi - 1
                 tsecondi.Text = secondi
-                cent = 60
+                cent = 99
                 tcent.Text = cent
+                ProgressBar1.Value = ProgressBar1.Value - 1
             End If
         Else
             cent = cent - 1

@@ -44,8 +44,10 @@ Public Class TestFinestre
                    c.tore.Text = "0"
                    c.tminuti.Text = "59"
                    c.tsecondi.Text = "59"
-                   c.tcent.Text = "58"
+                   c.tcent.Text = "59"
                    c.cstart.PerformClick()
+                   Attendi(Function() c.tcent.Text <> "59")
+                   Assert.Equal("0", c.tore.Text)
                    Attendi(Function() c.tore.Text = "1")
                    c.cstop.PerformClick()
                    Assert.Equal({"0", "0"}, {c.tminuti.Text, c.tsecondi.Text})
@@ -71,7 +73,7 @@ Public Class TestFinestre
                    c.tcent.Text = "0"
                    c.cstart.PerformClick()
                    c.tore.Text = "0"
-                   c.tcent.Text = "60"
+                   c.tcent.Text = "100"
                    c.cstart.PerformClick()
                    Assert.Equal({VUOTO, NON_NUMERO, ERRORE}, Messaggi)
                    Assert.False(c.Timer1.Enabled)
@@ -88,7 +90,10 @@ Public Class TestFinestre
                    r.tsecondi.Text = "1"
                    r.tcent.Text = "5"
                    r.cstart.PerformClick()
-                   Assert.Equal(65, r.ProgressBar1.Maximum)
+                   Assert.Equal(105, r.ProgressBar1.Maximum)
+                   Attendi(Function() r.tsecondi.Text = "0")
+                   r.creset.PerformClick()
+                   Assert.Equal(105, r.ProgressBar1.Value)
                    Attendi(Function() Messaggi.Count > 0)
                    Assert.Equal({"Count down completed."}, Messaggi)
                    Assert.Equal({"0", "0", "0", "0"}, {r.tore.Text, r.tminuti.Text, r.tsecondi.Text, r.tcent.Text})
@@ -155,6 +160,8 @@ Public Class TestFinestre
                        tasto("="c)
                        Assert.Equal(caso.Item2, s.tuno.Text)
                    Next
+                   s.tuno.Text = ""
+                   tasto("-"c)
                    Assert.Empty(Messaggi)
                End Sub)
     End Sub
