@@ -36,7 +36,7 @@ Partial Class cronos
         Me.lore = New System.Windows.Forms.Label()
         Me.lminuti = New System.Windows.Forms.Label()
         Me.lsecondi = New System.Windows.Forms.Label()
-        Me.ccentesimi = New System.Windows.Forms.Label()
+        Me.lcentesimi = New System.Windows.Forms.Label()
         Me.MenuStrip1.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -164,22 +164,22 @@ Partial Class cronos
         Me.lsecondi.TabIndex = 10
         Me.lsecondi.Text = "Seconds"
         '
-        'ccentesimi
+        'lcentesimi
         '
-        Me.ccentesimi.AutoSize = True
-        Me.ccentesimi.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ccentesimi.Location = New System.Drawing.Point(628, 151)
-        Me.ccentesimi.Name = "ccentesimi"
-        Me.ccentesimi.Size = New System.Drawing.Size(51, 20)
-        Me.ccentesimi.TabIndex = 11
-        Me.ccentesimi.Text = "Cents"
+        Me.lcentesimi.AutoSize = True
+        Me.lcentesimi.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lcentesimi.Location = New System.Drawing.Point(628, 151)
+        Me.lcentesimi.Name = "lcentesimi"
+        Me.lcentesimi.Size = New System.Drawing.Size(51, 20)
+        Me.lcentesimi.TabIndex = 11
+        Me.lcentesimi.Text = "Cents"
         '
         'cronos
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(761, 248)
-        Me.Controls.Add(Me.ccentesimi)
+        Me.Controls.Add(Me.lcentesimi)
         Me.Controls.Add(Me.lsecondi)
         Me.Controls.Add(Me.lminuti)
         Me.Controls.Add(Me.lore)
@@ -218,5 +218,5 @@ Partial Class cronos
     Friend WithEvents lore As System.Windows.Forms.Label
     Friend WithEvents lminuti As System.Windows.Forms.Label
     Friend WithEvents lsecondi As System.Windows.Forms.Label
-    Friend WithEvents ccentesimi As System.Windows.Forms.Label
+    Friend WithEvents lcentesimi As System.Windows.Forms.Label
 End Class

@@ -34,7 +34,7 @@ Partial Class rovescia
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip
         Me.FileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.ccentesimi = New System.Windows.Forms.Label
+        Me.lcentesimi = New System.Windows.Forms.Label
         Me.lsecondi = New System.Windows.Forms.Label
         Me.lminuti = New System.Windows.Forms.Label
         Me.lore = New System.Windows.Forms.Label
@@ -139,15 +139,15 @@ Partial Class rovescia
         Me.ExitToolStripMenuItem.Size = New System.Drawing.Size(92, 22)
         Me.ExitToolStripMenuItem.Text = "Exit"
         '
-        'ccentesimi
+        'lcentesimi
         '
-        Me.ccentesimi.AutoSize = True
-        Me.ccentesimi.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ccentesimi.Location = New System.Drawing.Point(631, 146)
-        Me.ccentesimi.Name = "ccentesimi"
-        Me.ccentesimi.Size = New System.Drawing.Size(51, 20)
-        Me.ccentesimi.TabIndex = 16
-        Me.ccentesimi.Text = "Cents"
+        Me.lcentesimi.AutoSize = True
+        Me.lcentesimi.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lcentesimi.Location = New System.Drawing.Point(631, 146)
+        Me.lcentesimi.Name = "lcentesimi"
+        Me.lcentesimi.Size = New System.Drawing.Size(51, 20)
+        Me.lcentesimi.TabIndex = 16
+        Me.lcentesimi.Text = "Cents"
         '
         'lsecondi
         '
@@ -184,7 +184,7 @@ Partial Class rovescia
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(768, 272)
-        Me.Controls.Add(Me.ccentesimi)
+        Me.Controls.Add(Me.lcentesimi)
         Me.Controls.Add(Me.lsecondi)
         Me.Controls.Add(Me.lminuti)
         Me.Controls.Add(Me.lore)
@@ -222,7 +222,7 @@ Partial Class rovescia
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ccentesimi As System.Windows.Forms.Label
+    Friend WithEvents lcentesimi As System.Windows.Forms.Label
     Friend WithEvents lsecondi As System.Windows.Forms.Label
     Friend WithEvents lminuti As System.Windows.Forms.Label
     Friend WithEvents lore As System.Windows.Forms.Label
